@@ -163,8 +163,20 @@ Module MainMod
         Return vrtCnStr
     End Function
 
+    ''' <summary>
+    ''' Runs RentaRen.sql, the schema beside the exe, when the database lacks its tables.
+    ''' </summary>
+    Public Sub dbExeDDLxIni()
+        Dim ctDtt As DataTable = Nothing
+        If dbExeDQLxDtt(ctDtt, "select rid from erule") < 0 Then
+            dbExeDMLxAny(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RentaRen.sql")))
+        End If
+    End Sub
+
     Public Sub Main()
-        MainWin.Show()
+        '-- Make the Tables on First Start
+        dbExeDDLxIni()
+        Application.Run(MainWin)
     End Sub
 
 End Module
