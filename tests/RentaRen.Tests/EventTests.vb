@@ -126,7 +126,7 @@ Public Class EventTests
     Public Sub SaveRollsTheStartForwardByEachRulesOwnStep()
         RunUi(Sub()
                   Dim ctWin = NewMainWin()
-                  Dim ctStart As Date = Minute(Now.AddDays(-400))
+                  Dim ctStart As Date = Minute(Now.AddDays(-395))
                   For Each xRule As DataRow In Rows("select rid, rfor, rmulti, r4vb from erule order by rid")
                       Dim ctRid As String = xRule("rid")
                       Dim ctFixed As Boolean = xRule("rfor") = 1
@@ -136,15 +136,17 @@ Public Class EventTests
                                    Save(f)
                                End Sub)
                       Click(ctWin.lblEvntAdd)
-                      '-- The save's step agrees with the rule's step, as the scan and the calendar take it
-                      Dim ctSaved As Date = CDate(Rows("select ndate from event where ename = 'Rule " & ctRid & "'")(0)(0))
+                      '-- The save steps as the rule does for the scan and the calendar: to the first date not
+                      '-- before the save, which lies between ctBefore and now
                       Dim ctStep As Integer = IIf(ctFixed, 1, 10) * xRule("rmulti")
-                      Dim ctNext As Date = ctStart
-                      Do While ctNext < ctBefore
-                          ctNext = DateAdd(xRule("r4vb"), ctStep, ctNext)
-                      Loop
-                      If ctNext < ctSaved Then ctNext = DateAdd(xRule("r4vb"), ctStep, ctNext)
-                      Assert.Equal(ctNext, ctSaved)
+                      Dim ctNext = Function(vNow As Date) As String
+                                       Dim ctDate As Date = ctStart
+                                       Do While ctDate < vNow
+                                           ctDate = DateAdd(xRule("r4vb"), ctStep, ctDate)
+                                       Loop
+                                       Return Format(ctDate, "yyyy-MM-dd HH:mm")
+                                   End Function
+                      Assert.Contains(Rows("select ndate from event where ename = 'Rule " & ctRid & "'")(0)(0), {ctNext(ctBefore), ctNext(Now)})
                   Next
                   Assert.Equal(12, Rows("select * from event").Count)
               End Sub)
