@@ -139,8 +139,8 @@ Public Class EventMgt
     End Sub
 
     Private Sub DoExit()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub TxtTypeVal_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtTypeVal.KeyPress

@@ -4,8 +4,8 @@
 Public Class HelpAbout
 
     Private Sub DoExit()
-        Dispose()
         Close()
+        Dispose()
     End Sub
     Private Sub lblEvntBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEvntBack.Click
         DoExit()
