@@ -1,8 +1,7 @@
 Public Class AlertTests
-    Private Shared Function Seed(ByVal vName As String, ByVal vDate As String, Optional ByVal vSts As Integer = 1) As String
+    Private Shared Sub Seed(ByVal vName As String, ByVal vDate As String, Optional ByVal vSts As Integer = 1)
         Exec("insert into alert(aname, adate, rsts) values ('" & vName & "', '" & vDate & "', " & vSts & ")")
-        Return vName
-    End Function
+    End Sub
 
     <Fact>
     Public Sub MinuteTickTurnsDueEventsIntoAlertsAndMovesThemOn()
