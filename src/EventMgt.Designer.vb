@@ -135,7 +135,6 @@ Partial Class EventMgt
         '
         Me.DdlTypeArg.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DdlTypeArg.FormattingEnabled = True
-        Me.DdlTypeArg.ItemHeight = 13
         Me.DdlTypeArg.Location = New System.Drawing.Point(177, 111)
         Me.DdlTypeArg.Margin = New System.Windows.Forms.Padding(0)
         Me.DdlTypeArg.Name = "DdlTypeArg"
@@ -146,7 +145,6 @@ Partial Class EventMgt
         '
         Me.DdlType1st.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DdlType1st.FormattingEnabled = True
-        Me.DdlType1st.ItemHeight = 13
         Me.DdlType1st.Location = New System.Drawing.Point(108, 80)
         Me.DdlType1st.Margin = New System.Windows.Forms.Padding(0)
         Me.DdlType1st.Name = "DdlType1st"
