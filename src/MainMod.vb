@@ -23,7 +23,9 @@ Module MainMod
       tn.Commit()
     Catch ex As Exception
       RowCnt = -1
-      tn.Rollback()
+      If Not tn Is Nothing Then
+        tn.Rollback()
+      End If
     Finally
       If Not tn Is Nothing Then
         tn.Dispose()

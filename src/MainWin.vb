@@ -561,6 +561,7 @@ Public Class MainWin
                                 End If
                                 xActvt = xActvt & xEvnt("ename")
                             Next xNdx
+                            Dim ctFnt As Font = xLbls.Font
                             If xActvt <> "" Then
                                 ' Labels are reused across months, so bold, tooltip and cursor are
                                 ' reset on every in-month day.
@@ -572,11 +573,14 @@ Public Class MainWin
                                 TtRemark.SetToolTip(xLbls, "")
                                 xLbls.Cursor = Cursors.Default
                             End If
+                            If Not xLbls.Font Is ctFnt Then ctFnt.Dispose()
                             '
                             '-- Aval Today Line
                             If Format(Now, "yyyyMMdd") = Format(xDate, "yyyyMMdd") Then
                                 ' Underline is added on top of whatever style was just set.
+                                ctFnt = xLbls.Font
                                 xLbls.Font = New Font(xLbls.Font, xLbls.Font.Style Or FontStyle.Underline)
+                                If Not xLbls.Font Is ctFnt Then ctFnt.Dispose()
                             End If
                             '
                         End If
@@ -615,19 +619,19 @@ Public Class MainWin
             '-- Add or Remove Startup Key in Registry
             Dim xKeyRgg As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
             '
-            With My.Computer.Registry.CurrentUser
+            Using xKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey(xKeyRgg, True)
                 '
-                If .OpenSubKey(xKeyRgg, True).GetValue(Application.ProductName) Is Nothing Then
-                    .OpenSubKey(xKeyRgg, True).SetValue(Application.ProductName, Application.ExecutablePath)
+                If xKey.GetValue(Application.ProductName) Is Nothing Then
+                    xKey.SetValue(Application.ProductName, Application.ExecutablePath)
                     MessageBox.Show("Successfully registered for startup.", "RentaRen")
                 Else
                     If MessageBox.Show("Already configured for startup." & vbCrLf & "Are you trying to unregister?", "RentaRen", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                        .OpenSubKey(xKeyRgg, True).DeleteValue(Application.ProductName)
+                        xKey.DeleteValue(Application.ProductName)
                         MessageBox.Show("Successfully unregistered for startup.", "RentaRen")
                     End If
                 End If
                 '
-            End With
+            End Using
             '
         Catch ex As Exception
             '

@@ -21,6 +21,11 @@ Public Class DataTests
                   NewDatabase()
                   Assert.Equal(-1L, RentaRen.MainMod.dbExeDMLxAny("insert into alert(aname, adate) values ('Lost', '2026-01-01 08:00');" & vbCrLf & "insert into erule(rid) values ('10')"))
                   Assert.Equal(0, Rows("select * from alert").Count)
+                  '-- A file that is no database: the transaction never begins
+                  For Each xFile As String In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*RentaRen.nfo")
+                      IO.File.WriteAllText(xFile, New String("x"c, 4096))
+                  Next
+                  Assert.Equal(-1L, RentaRen.MainMod.dbExeDMLxAny("delete from alert"))
               End Sub)
     End Sub
 End Class

@@ -77,25 +77,35 @@ Public Class PanelTests
     <Fact>
     Public Sub RegwAddsTheRunValueThenRemovesItAfterYes()
         '-- Windows always has the Run key; a fresh Mono registry gets it here. The value is named after the
-        '-- product, as the program's own Application.ProductName gives it.
-        Dim ctKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        '-- product, as the program's own Application.ProductName gives it. Each look opens the key anew, as
+        '-- under Mono a handle kept open goes stale once the program closes its own.
+        Dim ctRun As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
+        Dim ctValue = Function()
+                          Using ctKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(ctRun)
+                              Return ctKey.GetValue("RentaRen")
+                          End Using
+                      End Function
+        Dim ctDrop = Sub()
+                         Using ctKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(ctRun)
+                             ctKey.DeleteValue("RentaRen", False)
+                         End Using
+                     End Sub
         Try
-            ctKey.DeleteValue("RentaRen", False)
+            ctDrop()
             RunUi(Sub()
                       Dim ctWin = NewMainWin()
                       OnDialog(Sub(f) Press(f, "OK"))
                       Click(ctWin.lblRegw)
-                      Assert.Equal(Application.ExecutablePath, ctKey.GetValue("RentaRen"))
+                      Assert.Equal(Application.ExecutablePath, ctValue())
                       OnDialog(Sub(f)
                                    Press(f, "Yes")
                                    OnDialog(Sub(g) Press(g, "OK"))
                                End Sub)
                       Click(ctWin.lblRegw)
-                      Assert.Null(ctKey.GetValue("RentaRen"))
+                      Assert.Null(ctValue())
                   End Sub)
         Finally
-            ctKey.DeleteValue("RentaRen", False)
-            ctKey.Close()
+            ctDrop()
         End Try
     End Sub
 End Class
