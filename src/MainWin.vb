@@ -640,7 +640,7 @@ Public Class MainWin
         Finally
             '
             '-- Start Clock Timer
-            TmrClock.Enabled() = True
+            TmrClock.Enabled = True
             '
         End Try
         '
