@@ -93,7 +93,7 @@ Public Class EventMgt
                     Case "10", "11", "12", "13", "14"
                         fvDatY = fvDatY.AddYears(fvValuX)
                     Case "15"
-                        fvDatY = fvDatY.AddMonths(CInt(fvValuX * 3))
+                        fvDatY = fvDatY.AddMonths(fvValuX * 3)
                     Case "16"
                         fvDatY = fvDatY.AddMonths(fvValuX)
                     Case "17"
@@ -153,7 +153,7 @@ Public Class EventMgt
     End Sub
 
     Private Sub DdlType1st_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlType1st.SelectedIndexChanged
-        If DdlType1st.SelectedValue = "99" Then ' ?every
+        If DdlType1st.SelectedValue = "99" Then ' Every
             Dim fvSQLx As String = ""
             fvSQLx += "select rid, rtype [select] from erule where rfor = 0 order by rid desc"
             dbExeDQLxCmb(DdlTypeArg, fvSQLx)
